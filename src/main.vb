@@ -24,7 +24,7 @@ Public Class main
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles genButton.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles genButton.Click, ToolStripMenuItem1.Click
 
         ' A zero offset keeps the coordinates unchanged.
         generateScript(0, 0, 0)

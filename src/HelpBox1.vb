@@ -1,0 +1,3 @@
+Public Class HelpBox1
+
+End Class
