@@ -46,13 +46,13 @@ Partial Class main
         Me.MenuStrip3 = New System.Windows.Forms.MenuStrip()
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ClearAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GenerateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GenerateSimilarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CopyToClipboardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.similarButton = New System.Windows.Forms.Button()
+        Me.GenerateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.MenuStrip3.SuspendLayout()
@@ -152,7 +152,7 @@ Partial Class main
         '
         'Panel2
         '
-        Me.Panel2.Controls.Add(Me.Button1)
+        Me.Panel2.Controls.Add(Me.similarButton)
         Me.Panel2.Controls.Add(Me.generatedScript)
         Me.Panel2.Controls.Add(Me.copyButton)
         Me.Panel2.Controls.Add(Me.genButton)
@@ -245,7 +245,7 @@ Partial Class main
         '
         'OptionsToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClearAllToolStripMenuItem, Me.ToolStripMenuItem1, Me.CopyToClipboardToolStripMenuItem, Me.GenerateToolStripMenuItem})
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClearAllToolStripMenuItem, Me.GenerateToolStripMenuItem, Me.CopyToClipboardToolStripMenuItem, Me.GenerateSimilarToolStripMenuItem})
         Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
         Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.OptionsToolStripMenuItem.Text = "Tools"
@@ -256,11 +256,11 @@ Partial Class main
         Me.ClearAllToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
         Me.ClearAllToolStripMenuItem.Text = "Clear All"
         '
-        'GenerateToolStripMenuItem
+        'GenerateSimilarToolStripMenuItem
         '
-        Me.GenerateToolStripMenuItem.Name = "GenerateToolStripMenuItem"
-        Me.GenerateToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
-        Me.GenerateToolStripMenuItem.Text = "Generate Similar"
+        Me.GenerateSimilarToolStripMenuItem.Name = "GenerateSimilarToolStripMenuItem"
+        Me.GenerateSimilarToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me.GenerateSimilarToolStripMenuItem.Text = "Generate Similar"
         '
         'CopyToClipboardToolStripMenuItem
         '
@@ -287,20 +287,20 @@ Partial Class main
         Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(114, 22)
         Me.AboutToolStripMenuItem.Text = "About"
         '
-        'Button1
+        'similarButton
         '
-        Me.Button1.Location = New System.Drawing.Point(205, 144)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(100, 23)
-        Me.Button1.TabIndex = 5
-        Me.Button1.Text = "Generate Similar"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.similarButton.Location = New System.Drawing.Point(205, 144)
+        Me.similarButton.Name = "similarButton"
+        Me.similarButton.Size = New System.Drawing.Size(100, 23)
+        Me.similarButton.TabIndex = 5
+        Me.similarButton.Text = "Generate Similar"
+        Me.similarButton.UseVisualStyleBackColor = True
         '
-        'ToolStripMenuItem1
+        'GenerateToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(171, 22)
-        Me.ToolStripMenuItem1.Text = "Generate"
+        Me.GenerateToolStripMenuItem.Name = "GenerateToolStripMenuItem"
+        Me.GenerateToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me.GenerateToolStripMenuItem.Text = "Generate"
         '
         'main
         '
@@ -343,7 +343,7 @@ Partial Class main
     Friend WithEvents MenuStrip3 As System.Windows.Forms.MenuStrip
     Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ClearAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GenerateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GenerateSimilarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyToClipboardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -351,7 +351,7 @@ Partial Class main
     Friend WithEvents helloBox As System.Windows.Forms.CheckBox
     Friend WithEvents waypoints As System.Windows.Forms.TextBox
     Friend WithEvents generatedScript As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents similarButton As System.Windows.Forms.Button
+    Friend WithEvents GenerateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

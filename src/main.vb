@@ -24,7 +24,7 @@ Public Class main
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles genButton.Click, ToolStripMenuItem1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles genButton.Click, GenerateToolStripMenuItem.Click
 
         ' A zero offset keeps the coordinates unchanged.
         generateScript(0, 0, 0)
@@ -77,7 +77,7 @@ Public Class main
         My.Forms.AboutBox1.Show()
     End Sub
 
-    Private Sub GenerateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenerateToolStripMenuItem.Click
+    Private Sub GenerateSimilarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenerateSimilarToolStripMenuItem.Click
         GenerateSimilar()
     End Sub
 
@@ -210,7 +210,7 @@ Public Class main
     End Sub
 
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles similarButton.Click
         GenerateSimilar()
     End Sub
 End Class

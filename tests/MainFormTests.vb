@@ -105,7 +105,7 @@ Public Class MainFormTests
         Click("genButton")
         Dim fromButton As String = Box("generatedScript").Text
         Box("generatedScript").Text = ""
-        Click("ToolStripMenuItem1")
+        Click("GenerateToolStripMenuItem")
         Assert.Equal(fromButton, Box("generatedScript").Text)
     End Sub
 
@@ -120,7 +120,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub GenerateSimilarAddsOneOffsetWithinItsRanges()
-        For Each clicked As String In New String() {"Button1", "GenerateToolStripMenuItem"}
+        For Each clicked As String In New String() {"similarButton", "GenerateSimilarToolStripMenuItem"}
             Box("waypoints").Text = "100, 200, 30" & nl & "door" & nl & "-5,10,2"
             Click(clicked)
             Dim travel As New List(Of String)
