@@ -12,7 +12,7 @@ Public Class main
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         varName.Text = "state1"
         varInc.Text = "5"
         endingCommand.Text = "disable"
@@ -20,11 +20,11 @@ Public Class main
 
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles varName.TextChanged
+    Private Sub varName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles varName.TextChanged
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles genButton.Click, GenerateToolStripMenuItem.Click
+    Private Sub genButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles genButton.Click, GenerateToolStripMenuItem.Click
 
         ' A zero offset keeps the coordinates unchanged.
         generateScript(0, 0, 0)
@@ -34,7 +34,7 @@ Public Class main
 
     End Sub
 
-    Private Sub ToolStripContainer1_ContentPanel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentPanel.Load
+    Private Sub ContentPanel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentPanel.Load
 
     End Sub
 
@@ -46,7 +46,7 @@ Public Class main
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helloBox.CheckedChanged
+    Private Sub helloBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helloBox.CheckedChanged
 
     End Sub
 
@@ -210,7 +210,7 @@ Public Class main
     End Sub
 
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles similarButton.Click
+    Private Sub similarButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles similarButton.Click
         GenerateSimilar()
     End Sub
 End Class
